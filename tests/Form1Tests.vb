@@ -72,7 +72,7 @@ Public Class Form1Tests
     End Function
 
     Private Shared Sub ClickFineElaborazione()
-        Assert.Equal(0, XDoTool("search --sync --name ""^Fine Elaborazione$"" mousemove --window %1 10 10 click 1"))
+        Assert.Equal(0, XDoTool("search --sync --onlyvisible --name ""^Fine Elaborazione$"" mousemove --window %1 10 10 click 1"))
         Assert.Equal(0, XDoTool("search --sync --name ""^Logout$"""))
     End Sub
 
