@@ -21,8 +21,11 @@ Public Class Form1
         Fibo0 = 0
         Fibo1 = 1
         ListFibo.Items.Clear()
-        ListFibo.Items.Add(Fibo0)
-        ListFibo.Items.Add(Fibo1)
+        If N >= 1 Then ListFibo.Items.Add(Fibo0)
+        If N >= 2 Then
+            ListFibo.Items.Add(Fibo1)
+            Fibo2 = Fibo1
+        End If
         ' Starts at 3 because the first two terms are already listed.
         For I = 3 To N
             Fibo2 = Fibo0 + Fibo1
@@ -32,8 +35,9 @@ Public Class Form1
             Fibo0 = Fibo1
             Fibo1 = Fibo2
         Next
-        TNumeroFinale.Text = Fibo2
-        TSezioneAurea.Text = SezioneAurea
+        TNumeroFinale.Text = IIf(N >= 1, Fibo2, "")
+        ' The ratio needs two terms after the leading 0, so N of at least 3.
+        TSezioneAurea.Text = IIf(N >= 3, SezioneAurea, "")
     End Sub
 
     Private Sub BAzzera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BAzzera.Click
@@ -46,9 +50,10 @@ Public Class Form1
 
     Private Sub TNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TNumero.KeyPress
         Dim SEL As String
-        SEL = TNumero.Text & e.KeyChar
-        ' Checks the text as it would be after this key, so only 1 to 50 fits; a leading 0 is
-        ' refused.
-        If Val(SEL) < 1 Or Val(SEL) > 50 Then e.KeyChar = ""
+        SEL = TNumero.Text.Remove(TNumero.SelectionStart, TNumero.SelectionLength).Insert(TNumero.SelectionStart, e.KeyChar)
+        ' Checks the text as it would be after this key, so only the digits of 1 to 50 fit; a
+        ' leading 0 is refused. Control keys, such as Backspace, are left to the box.
+        If Char.IsControl(e.KeyChar) Then Exit Sub
+        If Not Char.IsDigit(e.KeyChar) Or Val(SEL) < 1 Or Val(SEL) > 50 Then e.KeyChar = ""
     End Sub
 End Class

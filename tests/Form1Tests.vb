@@ -28,6 +28,13 @@ Public Class Form1Tests
             Calcola(form, "50")
             Assert.Equal(50, Listed(form).Length)
             Assert.Equal("7778742049", form.Controls("TNumeroFinale").Text)
+
+            ' N = 1 lists 0 alone; N = 2 ends with 1, and two terms give no ratio yet.
+            Calcola(form, "1")
+            Assert.Equal({"0"}, Listed(form))
+            Calcola(form, "2")
+            Assert.Equal("1", form.Controls("TNumeroFinale").Text)
+            Assert.Equal("", form.Controls("TSezioneAurea").Text)
         End Using
     End Sub
 
@@ -44,10 +51,12 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' The key as TNumero takes it after its KeyPress handlers; ChrW(0) is a refused key.
+    ' The key as TNumero takes it after its KeyPress handlers, typed at the end of text; ChrW(0) is a
+    ' refused key.
     Private Shared Function Typed(form As Form1, text As String, key As Char) As Char
-        Dim box = form.Controls("TNumero")
+        Dim box = CType(form.Controls("TNumero"), TextBox)
         box.Text = text
+        box.SelectionStart = text.Length
         Dim e As New KeyPressEventArgs(key)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
         Return e.KeyChar
