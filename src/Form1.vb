@@ -50,10 +50,10 @@ Public Class Form1
 
     Private Sub TNumero_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TNumero.KeyPress
         Dim SEL As String
-        SEL = TNumero.Text.Remove(TNumero.SelectionStart, TNumero.SelectionLength).Insert(TNumero.SelectionStart, e.KeyChar)
         ' Checks the text as it would be after this key, so only the digits of 1 to 50 fit; a
         ' leading 0 is refused. Control keys, such as Backspace, are left to the box.
         If Char.IsControl(e.KeyChar) Then Exit Sub
+        SEL = TNumero.Text.Remove(TNumero.SelectionStart, TNumero.SelectionLength).Insert(TNumero.SelectionStart, e.KeyChar)
         If Not Char.IsDigit(e.KeyChar) Or Val(SEL) < 1 Or Val(SEL) > 50 Then e.KeyChar = ""
     End Sub
 End Class
